@@ -242,9 +242,7 @@ Public Class frmMain
         If 1 > num.Length Or num.Length > 22 Then
             MsgBox("Número para discar inválido", MsgBoxStyle.Exclamation, "Erro")
 
-        End If
-
-        If icBox.isConnected() Then
+        ElseIf icBox.isConnected() Then
             If icBox.dialNumber(num) Then
                 MsgBox("Comando discar enviado com sucesso", MsgBoxStyle.Information, "Info")
 
