@@ -78,15 +78,16 @@ Public Class FrmMainTests
     Sub RxSettingTakesOneToEightReadByVal(box As String, setButton As String, getButton As String, label As String, initial As String)
         Dim f = Open()
         Dim getter = CType(Find(f, getButton), Button)
+        Dim setter = CType(Find(f, setButton), Button)
         getter.PerformClick()
         Assert.Equal(initial, Find(f, label).Text)
         For Each value In {"0", "9", "", "abc"}
             Find(f, box).Text = value
-            CType(Find(f, setButton), Button).PerformClick()
+            setter.PerformClick()
             Assert.Equal(initial, Find(f, label).Text)
         Next
         Find(f, box).Text = "8x"
-        CType(Find(f, setButton), Button).PerformClick()
+        setter.PerformClick()
         Assert.Equal("8x", Find(f, label).Text)
         getter.PerformClick()
         Assert.Equal(" 8", Find(f, label).Text)
