@@ -28,6 +28,11 @@ Public Class frmMain
         trd.Start()
     End Sub
 
+    Private Sub frmMain_FormClosed(sender As Object, e As EventArgs) Handles MyBase.FormClosed
+        ' The worker's next Invoke would find the form's handle gone and end the process.
+        trd.Abort()
+    End Sub
+
     Private Sub listPorts()
         myPort = icBox.GetPorts()
 
