@@ -9,16 +9,6 @@ Module FormDriver
         Return f
     End Function
 
-    ''' <summary>
-    ''' The poll thread Invokes on the form while connected, so it is disconnected and left to
-    ''' settle before the form closes.
-    ''' </summary>
-    Sub Shut(f As frmMain)
-        f.btDesconectar.PerformClick()
-        Pump(700)
-        f.Close()
-    End Sub
-
     Sub Pump(ms As Integer, Optional done As Func(Of Boolean) = Nothing)
         Dim deadline = DateTime.Now.AddMilliseconds(ms)
         While DateTime.Now < deadline AndAlso (done Is Nothing OrElse Not done())

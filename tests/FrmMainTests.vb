@@ -34,7 +34,7 @@ Public Class FrmMainTests
         Assert.False(f.btConectar.Enabled)
         Assert.True(f.btDesconectar.Enabled)
         Assert.All(DeviceGroups(f), Sub(g) Assert.True(g.Enabled))
-        Shut(f)
+        f.Close()
     End Sub
 
     <Fact>
@@ -51,7 +51,7 @@ Public Class FrmMainTests
         Dim f = Open()
         f.btDesconectar.PerformClick()
         AssertDisconnected(f)
-        Shut(f)
+        f.Close()
     End Sub
 
     <Fact>
@@ -59,7 +59,7 @@ Public Class FrmMainTests
         Dim f = Open()
         f.btVersionInfo.PerformClick()
         Assert.Equal(GetType(IcBoxClassLibrary.IcBox).Assembly.GetName().Version.ToString(), f.lbVersionInfo.Text)
-        Shut(f)
+        f.Close()
     End Sub
 
     <Theory>
@@ -69,7 +69,7 @@ Public Class FrmMainTests
         Dim f = Open()
         CType(Find(f, button), Button).PerformClick()
         Assert.Equal("Conectado", Find(f, label).Text)
-        Shut(f)
+        f.Close()
     End Sub
 
     <Theory>
@@ -91,7 +91,7 @@ Public Class FrmMainTests
         Assert.Equal("8x", Find(f, label).Text)
         getter.PerformClick()
         Assert.Equal(" 8", Find(f, label).Text)
-        Shut(f)
+        f.Close()
     End Sub
 
     <Fact>
@@ -111,7 +111,7 @@ Public Class FrmMainTests
         f.edtId.Text = ""
         f.btSetId.PerformClick()
         Assert.Equal("000", f.lbId.Text)
-        Shut(f)
+        f.Close()
     End Sub
 
     <Fact>
@@ -127,7 +127,7 @@ Public Class FrmMainTests
         Assert.Equal({"Info"}, Press(f.btDiscar))
         f.btGancho.PerformClick()
         Assert.Equal("Fora do Gancho", f.lbGancho.Text)
-        Shut(f)
+        f.Close()
     End Sub
 
     <Fact>
@@ -148,6 +148,6 @@ Public Class FrmMainTests
         f.chkProgramacao.Checked = False
         Pump(3000, Function() f.txtBox.Lines.Length > 2)
         Assert.Equal({"DIAL 123", "DIAL 456", ""}, f.txtBox.Lines)
-        Shut(f)
+        f.Close()
     End Sub
 End Class
