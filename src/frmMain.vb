@@ -103,7 +103,7 @@ Public Class frmMain
 
     End Sub
 
-    Private Sub btnSend_Click(sender As Object, e As EventArgs) Handles btVersionInfo.Click
+    Private Sub btVersionInfo_Click(sender As Object, e As EventArgs) Handles btVersionInfo.Click
 
         If icBox.isConnected() Then
             lbVersionInfo.Text = icBox.getVersionInfo()
