@@ -319,7 +319,7 @@ Public Class frmMain
             Me.Invoke(d, New Object() {valor})
         Else
             ' Each event goes on its own line, ended by CR LF.
-            Me.txtBox.Text = Me.txtBox.Text + valor + Chr(13) + Chr(10)
+            Me.txtBox.Text = Me.txtBox.Text + valor + vbCrLf
         End If
     End Sub
 
