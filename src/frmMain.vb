@@ -50,13 +50,7 @@ Public Class frmMain
     End Sub
 
     Private Sub btnConnect_Click(sender As Object, e As EventArgs) Handles btConectar.Click
-        Dim port As String = cbxComPort.Text
-        Dim ret As Boolean
-
-
-        ret = icBox.openCom(port)
-
-        If (ret) Then
+        If icBox.openCom(cbxComPort.Text) Then
             btConectar.Enabled = False
             btDesconectar.Enabled = True
             setEnableGroups(True)
@@ -88,12 +82,7 @@ Public Class frmMain
     End Sub
 
     Private Sub btnDisconnect_Click(sender As Object, e As EventArgs) Handles btDesconectar.Click
-        Dim ret As Boolean
-
-
-        ret = icBox.closeCom()
-
-        If (ret) Then
+        If icBox.closeCom() Then
             btConectar.Enabled = True
             btDesconectar.Enabled = False
             setEnableGroups(False)
